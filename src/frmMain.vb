@@ -1,0 +1,23 @@
+Public Class frmMain
+    Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
+        Const intFIRST As Integer = 1
+        Const intLAST As Integer = 3
+        Dim intQuestion As Integer
+        ' Posttest loop: the prompt always runs once, so intQuestion's initial zero is never
+        ' tested.
+        Do
+            ' CInt rounds numeric text, so "2.6" is accepted as question 3.
+            intQuestion = CInt(InputBox("Enter a question to be answered from the menu on the main form", "Question Selection"))
+        Loop Until (intQuestion >= intFIRST And intQuestion <= intLAST)
+
+        ' The loop only exits with 1 to 3, so no Case Else is needed.
+        Select Case intQuestion
+            Case 1
+                txtAnswer.Text = "George Washington"
+            Case 2
+                txtAnswer.Text = "Hugh Henry Brackenridge"
+            Case 3
+                txtAnswer.Text = "Pittsburgh Steelers"
+        End Select
+    End Sub
+End Class
