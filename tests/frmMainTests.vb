@@ -24,17 +24,19 @@ Public Class frmMainTests
     <InlineData("1", "George Washington")>
     <InlineData("2", "Hugh Henry Brackenridge")>
     <InlineData("3", "Pittsburgh Steelers")>
-    Public Sub SelectAQuestion_AsksUntilOneToThreeThenAnswers(question As String, answer As String)
-        ' 0 and 4 lie just outside the menu, so each must be asked again.
-        Dim replies As New Queue(Of String)({"0", "4", question})
+    <InlineData(Nothing, "")>
+    Public Sub SelectAQuestion_AsksUntilOneToThreeOrCancelThenAnswers(question As String, answer As String)
+        ' Text, a number too large for an Integer, and 0 and 4 just outside the menu are each asked again;
+        ' a question of Nothing presses Cancel, which must end the selection with no answer.
+        Dim replies As New Queue(Of String)({"abc", "99999999999", "0", "4", question})
         Dim answered As Form = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each prompt As Form In Application.OpenForms
                                        If TypeOf prompt IsNot frmMain AndAlso prompt IsNot answered Then
                                            answered = prompt
-                                           prompt.Controls.OfType(Of TextBox)().Single().Text = replies.Dequeue()
-                                           prompt.AcceptButton.PerformClick()
+                                           prompt.Controls.OfType(Of TextBox)().Single().Text = replies.Peek()
+                                           If replies.Dequeue() Is Nothing Then prompt.CancelButton.PerformClick() Else prompt.AcceptButton.PerformClick()
                                            Exit For
                                        End If
                                    Next
