@@ -35,8 +35,9 @@ Public Class frmMainTests
                                    For Each prompt As Form In Application.OpenForms
                                        If TypeOf prompt IsNot frmMain AndAlso prompt IsNot answered Then
                                            answered = prompt
-                                           prompt.Controls.OfType(Of TextBox)().Single().Text = replies.Peek()
-                                           If replies.Dequeue() Is Nothing Then prompt.CancelButton.PerformClick() Else prompt.AcceptButton.PerformClick()
+                                           Dim reply As String = replies.Dequeue()
+                                           prompt.Controls.OfType(Of TextBox)().Single().Text = reply
+                                           If reply Is Nothing Then prompt.CancelButton.PerformClick() Else prompt.AcceptButton.PerformClick()
                                            Exit For
                                        End If
                                    Next
