@@ -1,5 +1,5 @@
 Public Class frmMain
-    Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
+    Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         Const intFIRST As Integer = 1
         Const intLAST As Integer = 3
         Dim intQuestion As Integer
