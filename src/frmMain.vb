@@ -7,11 +7,11 @@ Public Class frmMain
         ' Posttest loop: the prompt always runs once, so intQuestion's initial zero is never
         ' tested.
         Do
-            ' CInt rounds numeric text, so "2.6" is accepted as question 3.
             strInput = InputBox("Enter a question to be answered from the menu on the main form", "Question Selection")
             ' Cancel, or an empty box, gives an empty string and ends the selection.
             If strInput = "" Then Exit Sub
             Try
+                ' CInt rounds numeric text, so "2.6" is accepted as question 3.
                 intQuestion = CInt(strInput)
             Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
                 ' Text that is not a number, or too large for an Integer, is asked for again.
